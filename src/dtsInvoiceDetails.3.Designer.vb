@@ -10,6 +10,278 @@ Partial Public Class dtsInvoiceDetails
     Partial Public Class InvoiceDetails_ShipmentsDataTable
         Inherits Global.System.Data.DataTable
         
+        Private columnDetailsID As Global.System.Data.DataColumn
+        
+        Private columnRechnungsID As Global.System.Data.DataColumn
+        
+        Private columnRechnungsZeileID As Global.System.Data.DataColumn
+        
+        Private columnSendungsID As Global.System.Data.DataColumn
+        
+        Private columnType As Global.System.Data.DataColumn
+        
+        Private columnPreis_exkl As Global.System.Data.DataColumn
+        
+        Private columnPreis_inkl As Global.System.Data.DataColumn
+        
+        Private columnLeistungsdatum As Global.System.Data.DataColumn
+        
+        Private columnDepot As Global.System.Data.DataColumn
+        
+        Private columnTouren_Art As Global.System.Data.DataColumn
+        
+        Private columnSercice_Art As Global.System.Data.DataColumn
+        
+        Private columnFeeding As Global.System.Data.DataColumn
+        
+        Private columnOrig_Kundennummer As Global.System.Data.DataColumn
+        
+        Private columnKunden_Nummer As Global.System.Data.DataColumn
+        
+        Private columnEmpfänger_Adr As Global.System.Data.DataColumn
+        
+        Private columnFahrer_Empfänger_Adr As Global.System.Data.DataColumn
+        
+        Private columnSdg_Barcode As Global.System.Data.DataColumn
+        
+        Private columnOrig_Barcode As Global.System.Data.DataColumn
+        
+        Private columnReferenz_1 As Global.System.Data.DataColumn
+        
+        Private columnReferenz_2 As Global.System.Data.DataColumn
+        
+        Private columnSendungs_Status As Global.System.Data.DataColumn
+        
+        Private columnStatus_Stempel As Global.System.Data.DataColumn
+        
+        Private columnTourNummer As Global.System.Data.DataColumn
+        
+        Private columnColizahl_der_Sdg As Global.System.Data.DataColumn
+        
+        Private columnGesammtgewicht As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "InvoiceDetails_Shipments"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DetailsIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDetailsID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RechnungsIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRechnungsID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RechnungsZeileIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRechnungsZeileID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SendungsIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSendungsID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Preis_exklColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPreis_exkl
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Preis_inklColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPreis_inkl
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LeistungsdatumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeistungsdatum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DepotColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDepot
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Touren_ArtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTouren_Art
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Sercice_ArtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSercice_Art
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FeedingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFeeding
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Orig_KundennummerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOrig_Kundennummer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Kunden_NummerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKunden_Nummer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Empfänger_AdrColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmpfänger_Adr
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Fahrer_Empfänger_AdrColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFahrer_Empfänger_Adr
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Sdg_BarcodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSdg_Barcode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Orig_BarcodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOrig_Barcode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Referenz_1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnReferenz_1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Referenz_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnReferenz_2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Sendungs_StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSendungs_Status
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Status_StempelColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus_Stempel
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TourNummerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTourNummer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Colizahl_der_SdgColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnColizahl_der_Sdg
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GesammtgewichtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGesammtgewicht
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event InvoiceDetails_ShipmentsRowChanging As InvoiceDetails_ShipmentsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event InvoiceDetails_ShipmentsRowChanged As InvoiceDetails_ShipmentsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event InvoiceDetails_ShipmentsRowDeleting As InvoiceDetails_ShipmentsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event InvoiceDetails_ShipmentsRowDeleted As InvoiceDetails_ShipmentsRowChangeEventHandler
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()

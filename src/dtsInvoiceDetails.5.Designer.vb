@@ -8,6 +8,13 @@ Partial Public Class dtsInvoiceDetails
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableInvoiceDetails_RechZeile = CType(Me.Table,InvoiceDetails_RechZeileDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetMwStNull()
             Me(Me.tableInvoiceDetails_RechZeile.MwStColumn) = Global.System.Convert.DBNull
         End Sub
@@ -586,6 +593,22 @@ Partial Public Class dtsInvoiceDetails
             Me(Me.tableInvoiceDetails_Shipments.Kunden_NummerColumn) = Global.System.Convert.DBNull
         End Sub
         
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class InvoiceDetails_DetailNachweisRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableInvoiceDetails_DetailNachweis As InvoiceDetails_DetailNachweisDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableInvoiceDetails_DetailNachweis = CType(Me.Table,InvoiceDetails_DetailNachweisDataTable)
+        End Sub
     End Class
     
 End Class

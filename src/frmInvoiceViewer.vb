@@ -112,10 +112,10 @@ Public Class frmInvoiceViewer
     End Property
 
     Private Sub InvoiceDetails_RechZeileBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles InvoiceDetails_RechZeileBindingSource.CurrentChanged
-        ' Current is Nothing, and the position -1, when the filtered list is empty or still being
-        ' bound. The shipment and detail filters then keep their previous value.
+        ' Current is Nothing when the filtered list is empty. The shipment and detail filters then
+        ' keep their previous value.
         Dim policyBindingSource As BindingSource = DirectCast(sender, BindingSource)
-        If policyBindingSource Is Nothing OrElse policyBindingSource.Position < 0 Then Return
+        If policyBindingSource Is Nothing Then Return
         Dim rv As DataRowView = DirectCast(policyBindingSource.Current, DataRowView)
         If rv Is Nothing Then Return
         ' The first column of the current line row is taken as the line key. The same key filters

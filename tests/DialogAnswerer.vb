@@ -2,7 +2,7 @@
 ''' Answers the dialogs that a job opens, as a user would: a WinForms timer ticks inside the
 ''' dialog's own modal loop (Mono's MessageBox and SaveFileDialog are forms listed in
 ''' Application.OpenForms), reads a message box and presses OK, or types the next file name
-''' into a save dialog and presses Save.
+''' into a save dialog and presses Save (a save dialog it has no name for is closed).
 ''' </summary>
 Friend Class DialogAnswerer
     Implements IDisposable
@@ -23,6 +23,7 @@ Friend Class DialogAnswerer
                     Messages.Add(CStr(dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)))
                     dialog.Close()
                 Case "DialogForm"
+                    If saveAs.Count = 0 Then dialog.Close() : Continue For
                     Dim fileName As String = saveAs.Dequeue()
                     Controls(dialog).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
                     Controls(dialog).OfType(Of Button).First(Function(b) b.Text = "Save").PerformClick()

@@ -325,9 +325,10 @@ Public Class frmInvoiceViewer
                                 ' row is written.
                                 If Not TypeOf cell Is DBNull Then
                                     ' Line breaks inside a value would split the record, so CRLF
-                                    ' and LF-CR pairs become ", ".
+                                    ' and LF-CR pairs and a lone LF become ", ".
                                     cell = Replace(cell, vbCrLf, ", ")
                                     cell = Replace(cell, vbLf & vbCr, ", ")
+                                    cell = Replace(cell, vbLf, ", ")
                                     ' Semicolons inside a value become commas, so the field count
                                     ' per row stays fixed.
                                     line &= Replace(cell, ";", ",") & ";"
@@ -436,6 +437,7 @@ Public Class frmInvoiceViewer
                             If Not TypeOf cell Is DBNull Then
                                 cell = Replace(cell, vbCrLf, ", ")
                                 cell = Replace(cell, vbLf & vbCr, ", ")
+                                cell = Replace(cell, vbLf, ", ")
                                 line &= Replace(cell, ";", ",") & ";"
                             Else
                                 line &= ";"

@@ -114,14 +114,14 @@ Public Class frmInvoiceViewer
     Private Sub InvoiceDetails_RechZeileBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles InvoiceDetails_RechZeileBindingSource.CurrentChanged
         ' Current is Nothing when the filtered list is empty. The shipment and detail filters then
         ' keep their previous value.
-        Dim policyBindingSource As BindingSource = DirectCast(sender, BindingSource)
-        If policyBindingSource Is Nothing Then Return
-        Dim rv As DataRowView = DirectCast(policyBindingSource.Current, DataRowView)
+        Dim changedBindingSource As BindingSource = DirectCast(sender, BindingSource)
+        If changedBindingSource Is Nothing Then Return
+        Dim rv As DataRowView = DirectCast(changedBindingSource.Current, DataRowView)
         If rv Is Nothing Then Return
         ' The first column of the current line row is taken as the line key. The same key filters
         ' both child tables.
-        InvoiceDetails_ShipmentsBindingSource.Filter = CStr("RechnungsZeileID = " & rv.Row.ItemArray(0))
-        InvoiceDetails_DetailNachweisBindingSource.Filter = CStr("RechnungsZeileID = " & rv.Row.ItemArray(0))
+        InvoiceDetails_ShipmentsBindingSource.Filter = "RechnungsZeileID = " & rv.Row.ItemArray(0)
+        InvoiceDetails_DetailNachweisBindingSource.Filter = "RechnungsZeileID = " & rv.Row.ItemArray(0)
     End Sub
 
     ''' <summary>
@@ -129,24 +129,23 @@ Public Class frmInvoiceViewer
     ''' invoice ID.
     ''' </summary>
     Private Sub InvoiceDetails_InvoiceBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles InvoiceDetails_InvoiceBindingSource.CurrentChanged
-        Dim policyBindingSource As BindingSource = DirectCast(sender, BindingSource)
-        If policyBindingSource Is Nothing Then Return
-        Dim rv As DataRowView = DirectCast(policyBindingSource.Current, DataRowView)
+        Dim changedBindingSource As BindingSource = DirectCast(sender, BindingSource)
+        If changedBindingSource Is Nothing Then Return
+        Dim rv As DataRowView = DirectCast(changedBindingSource.Current, DataRowView)
         If rv Is Nothing Then Return
         Try
-            InvoiceDetails_RechZeileBindingSource.Filter = CStr("RechnungsID = " & rv.Row.ItemArray(0))
+            InvoiceDetails_RechZeileBindingSource.Filter = "RechnungsID = " & rv.Row.ItemArray(0)
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString)
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
     Private Sub AlleRechungsdetailsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlleRechungsdetailsToolStripMenuItem.Click
         Dim fInvoiceDetails As frmInvoiceDetails
-        Dim ta As DataTable = dts.Tables("InvoiceDetails_DetailNachweis")
 
         ' Hands over the whole detail table together with the ID text, and opens the window under
         ' the same MDI parent.
-        fInvoiceDetails = New frmInvoiceDetails(CStr(IDListBox.Text), ta)
+        fInvoiceDetails = New frmInvoiceDetails(IDListBox.Text, dts.Tables("InvoiceDetails_DetailNachweis"))
         fInvoiceDetails.MdiParent = Me.MdiParent
         fInvoiceDetails.Show()
     End Sub
@@ -155,8 +154,8 @@ Public Class frmInvoiceViewer
         ' The list box is bound to the table itself, not to this binding source. The list keeps
         ' showing all IDs while the binding source narrows to one row, and that row change
         ' refilters the lines.
-        Me.InvoiceDetails_InvoiceBindingSource.Filter = "ID = " & Me.IDListBox.Text.ToString
-        Me.rechungsID = Me.IDListBox.Text.ToString
+        Me.InvoiceDetails_InvoiceBindingSource.Filter = "ID = " & Me.IDListBox.Text
+        Me.rechungsID = Me.IDListBox.Text
     End Sub
 
     ''' <summary>
@@ -295,7 +294,6 @@ Public Class frmInvoiceViewer
 
         Dim fPath As String = ""
         Dim Zeile As New System.Text.StringBuilder
-        fPath = ""
         Dim line As String = ""
 
         SaveFileDialog1.Title = "Rechung als CSV exportieren"
@@ -393,8 +391,7 @@ Public Class frmInvoiceViewer
 
             Return File.FullName
         Catch ex As Exception
-            Dim errString As String = ex.Message & vbCrLf & ex.StackTrace
-            MessageBox.Show(errString, "Verzeichnisfehler")
+            MessageBox.Show(ex.Message & vbCrLf & ex.StackTrace, "Verzeichnisfehler")
         End Try
         ' Reached only after an error has been shown.
         Return Nothing
@@ -409,7 +406,6 @@ Public Class frmInvoiceViewer
 
         Dim fPath As String = ""
         Dim Zeile As New System.Text.StringBuilder
-        fPath = ""
         Dim line As String = ""
 
         SaveFileDialog1.Title = "Rechung als CSV exportieren"

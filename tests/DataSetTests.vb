@@ -1,10 +1,10 @@
 ''' <summary>
-''' J11: an invoice built in the typed data set dtsInvoiceDetails.
+''' An invoice built in the typed data set dtsInvoiceDetails.
 ''' </summary>
 Public Class DataSetTests
 
     <Fact>
-    Public Sub J11_TypedTablesAddRowsAndFindThemByKey()
+    Public Sub TypedTablesAddRowsAndFindThemByKey()
         Dim dts As New dtsInvoiceDetails
         Assert.Equal({"InvoiceDetails_Invoice", "InvoiceDetails_RechZeile", "InvoiceDetails_Shipments", "InvoiceDetails_DetailNachweis", "tb_InvoiceDetails_Processing"},
                      dts.Tables.Cast(Of DataTable).Select(Function(t) t.TableName))

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs J6-J9: the CSV exports of the viewer on samples/invoice.xml, with the save dialog
+''' The CSV exports of the viewer on samples/invoice.xml, with the save dialog
 ''' answered by a file name in a new temporary folder; then GetUniqueFileName's branches.
 ''' </summary>
 Public Class ExportTests
@@ -35,7 +35,7 @@ Public Class ExportTests
     End Function
 
     <Fact>
-    Public Sub J6_LinesExportWritesEveryLineAndATakenNameGets001()
+    Public Sub LinesExportWritesEveryLineAndATakenNameGets001()
         Assert.Empty(Export("Rechnungszeilen exportieren (CSV)", "zeilen.csv", "zeilen.csv"))
 
         Assert.Equal({"zeilen_5001_InvoiceDetails_RechZeile.csv", "zeilen_5001_InvoiceDetails_RechZeile_001.csv"}, Files())
@@ -48,7 +48,7 @@ Public Class ExportTests
     End Sub
 
     <Fact>
-    Public Sub J7_ShipmentsExportWritesEveryShipment()
+    Public Sub ShipmentsExportWritesEveryShipment()
         Export("Sendungsdetails exportieren (CSV)", "sendungen.csv")
 
         Dim written As String() = Lines("sendungen_5001_InvoiceDetails_Shipments.csv")
@@ -57,7 +57,7 @@ Public Class ExportTests
     End Sub
 
     <Fact>
-    Public Sub J8_DetailRecordsExportWritesEveryDetailRecord()
+    Public Sub DetailRecordsExportWritesEveryDetailRecord()
         Export("sämtliche Detailnachweise exportieren (CSV)", "details.csv")
 
         Assert.Equal({"11;5001;70011;Paket 0-5 kg;CH0001;3.2;12.50;",
@@ -67,7 +67,7 @@ Public Class ExportTests
     End Sub
 
     <Fact>
-    Public Sub J9_ExportAllWritesOneFilePerTableWithRows()
+    Public Sub ExportAllWritesOneFilePerTableWithRows()
         Assert.Empty(Export("Export als CSV", "rechnung.csv"))
 
         Assert.Equal({"rechnung_5001_InvoiceDetails_DetailNachweis.csv", "rechnung_5001_InvoiceDetails_Invoice.csv",

@@ -1,7 +1,7 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Jobs J1-J5 and J10 on samples/invoice.xml (invoices 5001 with lines 70011 and 70012, and
+''' Opening and browsing samples/invoice.xml (invoices 5001 with lines 70011 and 70012, and
 ''' 5002 with line 70021), through the viewer as the start creates it.
 ''' </summary>
 Public Class ViewerTests
@@ -27,7 +27,7 @@ Public Class ViewerTests
     End Function
 
     <Fact>
-    Public Sub J1_OpeningTheFileShowsIdsFirstHeaderTotalsAndTabCounts()
+    Public Sub OpeningTheFileShowsIdsFirstHeaderTotalsAndTabCounts()
         Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
         Try
@@ -52,7 +52,7 @@ Public Class ViewerTests
     End Sub
 
     <Fact>
-    Public Sub J2_ChoosingAnotherInvoiceSwitchesHeaderLinesAndTheirChildren()
+    Public Sub ChoosingAnotherInvoiceSwitchesHeaderLinesAndTheirChildren()
         Using viewer As frmInvoiceViewer = Open(SamplePath)
             viewer.IDListBox.SelectedIndex = 1
             Application.DoEvents()
@@ -71,7 +71,7 @@ Public Class ViewerTests
     End Sub
 
     <Fact>
-    Public Sub J3_ChoosingALineShowsThatLinesShipmentsAndDetails()
+    Public Sub ChoosingALineShowsThatLinesShipmentsAndDetails()
         Using viewer As frmInvoiceViewer = Open(SamplePath)
             Dim lines As DataGridView = viewer.tabRechnungszeilen.Controls.OfType(Of DataGridView).Single()
             lines.CurrentCell = lines.Rows(1).Cells(0)
@@ -84,7 +84,7 @@ Public Class ViewerTests
     End Sub
 
     <Fact>
-    Public Sub J4_ATableWithoutFixedTabGetsOneTabFilteredToTheOpeningInvoice()
+    Public Sub ATableWithoutFixedTabGetsOneTabFilteredToTheOpeningInvoice()
         Using viewer As frmInvoiceViewer = Open(SamplePath)
             Assert.Equal({"Zeilen (2)", "Sendungsdetails (2)", "Detailnachweis (2)", "InvoiceDetails_Zusatzleistungen"},
                          viewer.TbCInvoice.TabPages.Cast(Of TabPage).Select(Function(p) p.Text))
@@ -96,7 +96,7 @@ Public Class ViewerTests
     End Sub
 
     <Fact>
-    Public Sub J5_AllDetailsOpensAWindowWithEveryDetailRecordOfTheSelectedInvoice()
+    Public Sub AllDetailsOpensAWindowWithEveryDetailRecordOfTheSelectedInvoice()
         Using viewer As frmInvoiceViewer = Open(SamplePath)
             For Each pick In {New With {.Index = 0, .ID = "5001", .Barcodes = {"CH0001", "CH0002", "CH0003"}},
                               New With {.Index = 1, .ID = "5002", .Barcodes = {"CH0004"}}}
@@ -113,7 +113,7 @@ Public Class ViewerTests
     End Sub
 
     <Fact>
-    Public Sub J10_AFileThatIsNotXmlShowsTheErrorAndTheProgramEnds()
+    Public Sub AFileThatIsNotXmlShowsTheErrorAndTheProgramEnds()
         Dim path As String = IO.Path.GetTempFileName()
         IO.File.WriteAllText(path, "Rechnung 5001, kein XML")
         Try
